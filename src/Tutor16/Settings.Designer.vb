@@ -18,18 +18,3 @@ Friend NotInheritable Class Settings
     End Property
 End Class
 End Namespace
-
-Namespace My
-
-    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
-     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
-    Friend Module MySettingsProperty
-
-        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
-        Friend ReadOnly Property Settings() As Global.Tutor16.Settings
-            Get
-                Return Global.Tutor16.Settings.Default
-            End Get
-        End Property
-    End Module
-End Namespace
