@@ -3,7 +3,6 @@
 ' schema is the user, so the file is attached under the connection string's User Id.
 Imports System.Data
 Imports System.Data.Common
-Imports Microsoft.Data.Sqlite
 
 Namespace System.Data.OracleClient
 
@@ -25,16 +24,7 @@ Namespace System.Data.OracleClient
     End Class
 
     Public Class OracleCommand
-        Inherits SqliteCommand
-
-        Public Shadows Property Connection() As OracleConnection
-            Get
-                Return CType(MyBase.Connection, OracleConnection)
-            End Get
-            Set(ByVal value As OracleConnection)
-                MyBase.Connection = value
-            End Set
-        End Property
+        Inherits SqliteStandIn.StandInCommand(Of OracleConnection)
     End Class
 
     Public Class OracleParameter
@@ -46,43 +36,7 @@ Namespace System.Data.OracleClient
     End Class
 
     Public Class OracleDataAdapter
-        Inherits DbDataAdapter
-
-        Public Shadows Property SelectCommand() As OracleCommand
-            Get
-                Return CType(MyBase.SelectCommand, OracleCommand)
-            End Get
-            Set(ByVal value As OracleCommand)
-                MyBase.SelectCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property InsertCommand() As OracleCommand
-            Get
-                Return CType(MyBase.InsertCommand, OracleCommand)
-            End Get
-            Set(ByVal value As OracleCommand)
-                MyBase.InsertCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property UpdateCommand() As OracleCommand
-            Get
-                Return CType(MyBase.UpdateCommand, OracleCommand)
-            End Get
-            Set(ByVal value As OracleCommand)
-                MyBase.UpdateCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property DeleteCommand() As OracleCommand
-            Get
-                Return CType(MyBase.DeleteCommand, OracleCommand)
-            End Get
-            Set(ByVal value As OracleCommand)
-                MyBase.DeleteCommand = value
-            End Set
-        End Property
+        Inherits SqliteStandIn.StandInDataAdapter(Of OracleCommand)
     End Class
 
 End Namespace

@@ -3,7 +3,6 @@
 ' names the schema [dbo].
 Imports System.Data
 Imports System.Data.Common
-Imports Microsoft.Data.Sqlite
 
 Namespace System.Data.SqlClient
 
@@ -20,18 +19,9 @@ Namespace System.Data.SqlClient
     End Class
 
     Public Class SqlCommand
-        Inherits SqliteCommand
+        Inherits SqliteStandIn.StandInCommand(Of SqlConnection)
 
         Private _transaction As SqlTransaction
-
-        Public Shadows Property Connection() As SqlConnection
-            Get
-                Return CType(MyBase.Connection, SqlConnection)
-            End Get
-            Set(ByVal value As SqlConnection)
-                MyBase.Connection = value
-            End Set
-        End Property
 
         Public Shadows Property Transaction() As SqlTransaction
             Get
@@ -52,43 +42,7 @@ Namespace System.Data.SqlClient
     End Class
 
     Public Class SqlDataAdapter
-        Inherits DbDataAdapter
-
-        Public Shadows Property SelectCommand() As SqlCommand
-            Get
-                Return CType(MyBase.SelectCommand, SqlCommand)
-            End Get
-            Set(ByVal value As SqlCommand)
-                MyBase.SelectCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property InsertCommand() As SqlCommand
-            Get
-                Return CType(MyBase.InsertCommand, SqlCommand)
-            End Get
-            Set(ByVal value As SqlCommand)
-                MyBase.InsertCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property UpdateCommand() As SqlCommand
-            Get
-                Return CType(MyBase.UpdateCommand, SqlCommand)
-            End Get
-            Set(ByVal value As SqlCommand)
-                MyBase.UpdateCommand = value
-            End Set
-        End Property
-
-        Public Shadows Property DeleteCommand() As SqlCommand
-            Get
-                Return CType(MyBase.DeleteCommand, SqlCommand)
-            End Get
-            Set(ByVal value As SqlCommand)
-                MyBase.DeleteCommand = value
-            End Set
-        End Property
+        Inherits SqliteStandIn.StandInDataAdapter(Of SqlCommand)
     End Class
 
 End Namespace

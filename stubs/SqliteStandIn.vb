@@ -13,7 +13,7 @@ Namespace SqliteStandIn
 
         Private _schema As String
 
-        ' Picks the schema name out of the connection string (Nothing: a fixed one).
+        ' The schema name that the SQL uses, given the connection string's settings.
         Protected MustOverride Function SchemaName(ByVal settings As DbConnectionStringBuilder) As String
 
         Public Overrides Property ConnectionString() As String
@@ -50,6 +50,61 @@ Namespace SqliteStandIn
             End If
             MyBase.Close()
         End Sub
+    End Class
+
+    ' A command whose connection is the stand-in's own connection type.
+    Public Class StandInCommand(Of TConnection As SqliteConnection)
+        Inherits SqliteCommand
+
+        Public Shadows Property Connection() As TConnection
+            Get
+                Return CType(MyBase.Connection, TConnection)
+            End Get
+            Set(ByVal value As TConnection)
+                MyBase.Connection = value
+            End Set
+        End Property
+    End Class
+
+    ' A DataAdapter whose commands are the stand-in's own command type.
+    Public Class StandInDataAdapter(Of TCommand As SqliteCommand)
+        Inherits DbDataAdapter
+
+        Public Shadows Property SelectCommand() As TCommand
+            Get
+                Return CType(MyBase.SelectCommand, TCommand)
+            End Get
+            Set(ByVal value As TCommand)
+                MyBase.SelectCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property InsertCommand() As TCommand
+            Get
+                Return CType(MyBase.InsertCommand, TCommand)
+            End Get
+            Set(ByVal value As TCommand)
+                MyBase.InsertCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property UpdateCommand() As TCommand
+            Get
+                Return CType(MyBase.UpdateCommand, TCommand)
+            End Get
+            Set(ByVal value As TCommand)
+                MyBase.UpdateCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property DeleteCommand() As TCommand
+            Get
+                Return CType(MyBase.DeleteCommand, TCommand)
+            End Get
+            Set(ByVal value As TCommand)
+                MyBase.DeleteCommand = value
+            End Set
+        End Property
     End Class
 
     ' A parameter that keeps the row version it is given, which SqliteParameter does not.
