@@ -90,4 +90,18 @@ Public Class CamadaWinDataSetTests
         Assert.Equal("0.4", copy.DataTableCES(0).Valor)
     End Sub
 
+    <Fact>
+    Public Sub Grafico01Table_SurvivesXmlRoundTripOnItsOwn()
+        Dim table As New DataSet1.Grafico01DataTable()
+        table.AddGrafico01Row("1", "2")
+        table.AddGrafico01Row("3", "4")
+        Dim serializer As New XmlSerializer(GetType(DataSet1.Grafico01DataTable))
+        Dim writer As New StringWriter()
+        serializer.Serialize(writer, table)
+        Dim copy = CType(serializer.Deserialize(New StringReader(writer.ToString())), DataSet1.Grafico01DataTable)
+        Assert.Equal(2, copy.Count)
+        Assert.Equal("2", copy(0).Y)
+        Assert.Equal("3", copy(1).X)
+    End Sub
+
 End Class

@@ -57,6 +57,9 @@ Public Class WindowsApplication1Tests
         Dim clone = CType(copy.Clone(), DataSet1)
         Assert.Same(clone.Tables("Perfil HEA"), clone.Perfil_HEA)
         Assert.Same(clone.Perfil_HEA.Columns("h (mm)"), clone.Perfil_HEA._h__mm_Column)
+        Dim schemas As New Xml.Schema.XmlSchemaSet()
+        Assert.Equal("Perfil_UPNDataTable", DataSet1.Perfil_UPNDataTable.GetTypedTableSchema(schemas).Attributes.OfType(Of Xml.Schema.XmlSchemaAttribute)().Last().FixedValue)
+        Assert.Equal(1, schemas.Count)
     End Sub
 
 End Class
